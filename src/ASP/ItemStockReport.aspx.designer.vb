@@ -868,7 +868,6 @@ Namespace ASP
             Me.UpdatePanel2 = panel
             panel.ContentTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control11))
             panel.ID = "UpdatePanel2"
-            CType(panel, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 100%;")
             Me.__BuildControl__control31(panel.Triggers)
             Return panel
         End Function
