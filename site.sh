@@ -13,6 +13,12 @@ fi
 (cd src && npm install --no-audit --no-fund --silent)
 dotnet build src/App.vbproj -nologo -v q
 
+# The old web server, if any, stops first: it holds connections to the database.
+mkdir -p .run/tmp
+pkill -f fastcgi-mono-server4 || true
+pkill -f "nginx -p .run/" || true
+sleep 1
+
 # PostgreSQL: a new database from the schema on every start.
 pg_ctlcluster "$(ls /etc/postgresql | sort -n | tail -1)" main start 2>/dev/null || true
 su postgres -c "psql -q -v ON_ERROR_STOP=1" <<'SQL'
@@ -23,11 +29,7 @@ CREATE DATABASE indent OWNER indent;
 SQL
 PGPASSWORD=indent psql -q -v ON_ERROR_STOP=1 -h 127.0.0.1 -U indent -d indent -f src/schema.sql
 
-# The web server: the old one, if any, stops first.
-mkdir -p .run/tmp
-pkill -f fastcgi-mono-server4 || true
-[ -f .run/nginx.pid ] && nginx -p .run/ -c "$PWD/nginx.conf" -s stop 2>/dev/null || true
-sleep 1
+# The web server.
 nohup fastcgi-mono-server4 --applications=/:"$PWD/src" --socket=tcp:127.0.0.1:9000 >.run/mono.log 2>&1 &
 nginx -p .run/ -c "$PWD/nginx.conf"
 for _ in $(seq 60); do
