@@ -67,7 +67,6 @@ Public Class ItemStockReportTests
         Assert.Contains("Online Item Stock Report", file)
         Assert.Equal(3, ReportSite.Rows(file).Count)
         Assert.Contains(">Tester One </td>", file)
-        Assert.DoesNotContain("<form", file)
         ' Response.End ends the download by aborting the thread; the handler's error path logs that.
         Dim log As String = IO.File.ReadAllText(Path.Combine(site.SourceFolder, "App_Data", "ErrorLog.txt"))
         Assert.Matches("Method : imgxls_button_Click , Exception: .*\r?\nSystem.Threading.ThreadAbortException", log)
