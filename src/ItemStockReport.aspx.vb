@@ -81,11 +81,12 @@ Partial Class Indent_ItemStockReport
             Dim objiBB As New IndentBLL
             ' Empty text boxes are passed as empty strings, never Nothing.
             _dt = objiBB.AllItemStockList(Code, txtItem.Value, txtItemAlias.Value, txtCategory.Value, mode)
+            ' Kept for the postback that follows, where GetData reads it.
+            ViewState("DtList") = _dt
             If Not IsNothing(_dt) Then
                 If _dt.Rows.Count > 0 Then
                     ' _DtList and _dt are the same table object, so the heading row below is added
-                    ' to both. Page fields are recreated on each request, so they hold rows only
-                    ' within the request that ran this method.
+                    ' to both.
                     _DtList = _dt
                     If Code <> "" Then
                         Dim dr As DataRow
@@ -274,8 +275,9 @@ Partial Class Indent_ItemStockReport
 
     Public Function GetData() As DataTable
         Try
-            ' Returns the same table whether or not it has rows; the warning is only shown to the
-            ' user.
+            ' The last search's table, kept in ViewState by LoadItems. Returns the same table
+            ' whether or not it has rows; the warning is only shown to the user.
+            If ViewState("DtList") IsNot Nothing Then _DtList = ViewState("DtList")
             If _DtList.Rows.Count > 0 Then
                 Return _DtList
             Else

@@ -287,7 +287,7 @@ Namespace ASP
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control15() As System.Web.UI.WebControls.ListItem
             Dim item As New System.Web.UI.WebControls.ListItem()
-            item.Value = "Z"
+            item.Value = "A"
             item.Text = "All"
             Return item
         End Function
@@ -860,6 +860,9 @@ Namespace ASP
             __ctrl.Add(hiddenTrigger)
             Dim wordTrigger As System.Web.UI.PostBackTrigger = Me.__BuildControl__control33()
             __ctrl.Add(wordTrigger)
+            Dim excelTrigger As New System.Web.UI.PostBackTrigger()
+            excelTrigger.ControlID = "imgbtn_excel"
+            __ctrl.Add(excelTrigger)
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()>

@@ -72,6 +72,13 @@ Public Class ItemStockReportTests
         Assert.Matches("Method : imgxls_button_Click , Exception: .*\r?\nSystem.Threading.ThreadAbortException", log)
     End Sub
 
+    <Fact>
+    Public Sub ExcelButtonIsAFullPostbackAsWordIs()
+        Dim fullPostbacks As String = Regex.Match(ReportSite.SignIn(browser), "_updateControls\(\[[^\]]*\], \[[^\]]*\], \[([^\]]*)\]").Groups(1).Value
+        Assert.Contains("'btnWord'", fullPostbacks)
+        Assert.Contains("'imgbtn_excel'", fullPostbacks)
+    End Sub
+
     ' Job 4
     <Fact>
     Public Sub WordExportDownloadsTheTableTitledWithTheSessionsOutlet()
@@ -89,6 +96,13 @@ Public Class ItemStockReportTests
         Dim page As String = ReportSite.PostForPage(browser, Search(), "btnPrint1", "Print")
         Assert.Contains("$('#imgbtn_print').click();", page)
         Assert.Contains("Print[Alt+P]", page)
+        Assert.DoesNotContain("ShowError('Warning'", page)
+    End Sub
+
+    <Fact>
+    Public Sub HiddenPrintButtonAfterASearchWithNoRowsWarns()
+        Dim page As String = ReportSite.PostForPage(browser, Search("txtItem", "no such item"), "txtItem", "no such item", "btnPrint1", "Print")
+        Assert.Contains("ShowError('Warning','No data found ');", page)
     End Sub
 
     ' Job 6
@@ -106,6 +120,12 @@ Public Class ItemStockReportTests
     Public Sub StockModeSListsItemsInStockAndZItemsWithNilStock()
         Assert.Equal({"Tablets|Ibuprofen", "Tablets|Paracetamol"}, Names(Search("ddlOutlet", "TA", "selStockType", "S")))
         Assert.Equal({"Capsules|Amoxicillin", "Consumables|Cotton"}, Names(Search("ddlOutlet", "TA", "selStockType", "Z")))
+    End Sub
+
+    <Fact>
+    Public Sub StockTypeAllListsItemsInStockAndWithNilStock()
+        Dim all As String = Regex.Match(ReportSite.SignIn(browser), "<option value=""([^""]*)"">All</option>").Groups(1).Value
+        Assert.Equal({"Capsules|Amoxicillin", "Consumables|Cotton", "Tablets|Ibuprofen", "Tablets|Paracetamol"}, Names(Search("ddlOutlet", "TA", "selStockType", all)))
     End Sub
 
     <Fact>
