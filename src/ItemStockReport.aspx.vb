@@ -222,6 +222,7 @@ Partial Class Indent_ItemStockReport
         Catch ex As Exception
             Dim _genFun As New GenFunction
             objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Current.Request.RawUrl, ex, "", "")
+            If TypeOf ex Is System.Threading.ThreadAbortException Then Throw
         End Try
     End Sub
 
@@ -261,6 +262,7 @@ Partial Class Indent_ItemStockReport
             Response.End()
         Catch ex As Exception
             objGenFun.AddToLogFile("Method : " & System.Reflection.MethodBase.GetCurrentMethod().Name & " , Exception: " & ex.Message & " Exception Path : " & Current.Request.RawUrl, ex, "", "")
+            If TypeOf ex Is System.Threading.ThreadAbortException Then Throw
         End Try
     End Sub
 
@@ -297,6 +299,7 @@ Partial Class Indent_ItemStockReport
     Protected Sub btnhidCancel_ServerClick(sender As Object, e As System.EventArgs) Handles btnhidCancel.ServerClick
         RptrStoreRequestTable.DataSource = Nothing
         RptrStoreRequestTable.DataBind()
+        ViewState("DtList") = Nothing
         ddlOutlet.SelectedIndex = 0
         imgbtn_excel.Visible = False
         btnWord.Visible = False

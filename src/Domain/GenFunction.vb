@@ -9,6 +9,8 @@ Namespace Cylaza.Mediware.CAS.Domain
     ''' </summary>
     Public Class GenFunction
 
+        Private Shared ReadOnly LogLock As New Object
+
         ''' <summary>
         ''' Sends a request with no signed-in user (no Session("UserCode")) to the sign-in URL and
         ''' ends it there.
@@ -26,7 +28,10 @@ Namespace Cylaza.Mediware.CAS.Domain
         Public Sub AddToLogFile(ByVal message As String, ByVal ex As Exception, ByVal note1 As String, ByVal note2 As String)
             Dim logFile As String = HostingEnvironment.MapPath(ConfigurationManager.AppSettings("ErrorLogFile"))
             Directory.CreateDirectory(Path.GetDirectoryName(logFile))
-            File.AppendAllText(logFile, DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & message & " " & note1 & " " & note2 & vbCrLf & ex.ToString() & vbCrLf)
+            ' One writer at a time: two requests failing at once would otherwise collide on the file.
+            SyncLock LogLock
+                File.AppendAllText(logFile, DateTime.Now.ToString("yyyy-MM-dd HH:mm:ss") & " " & message & " " & note1 & " " & note2 & vbCrLf & ex.ToString() & vbCrLf)
+            End SyncLock
         End Sub
 
         ''' <summary>

@@ -57,10 +57,27 @@ Public Class ItemStockReportTests
         Assert.DoesNotContain("name=""imgbtn_print""", page)
     End Sub
 
+    ''' <summary>
+    ''' Downloads an export twenty times, each after the page's jQuery script as a browser loads
+    ''' it (a request of another kind just before makes the end of the download likelier to be
+    ''' lost under Mono); each file must end with the printed-user row, with no page after it.
+    ''' </summary>
+    Private Function Download(ByVal page As String, ByVal ParamArray pairs() As String) As Net.Http.HttpResponseMessage
+        Dim response As Net.Http.HttpResponseMessage = Nothing
+        For i As Integer = 1 To 20
+            browser.GetAsync("node_modules/jquery/dist/jquery.min.js").Result.Dispose()
+            response = ReportSite.Post(browser, page, pairs)
+            Dim file As String = response.Content.ReadAsStringAsync().Result
+            Assert.EndsWith("</tr>", file)
+            Assert.DoesNotContain("<form", file)
+        Next
+        Return response
+    End Function
+
     ' Jobs 3 and 7
     <Fact>
     Public Sub ExcelExportDownloadsHeaderTableAndPrintedUserAndLogsTheEndedRequest()
-        Dim response = ReportSite.Post(browser, Search("ddlOutlet", "TA"), "ddlOutlet", "TA", "imgbtn_excel", "Excel")
+        Dim response = Download(Search("ddlOutlet", "TA"), "ddlOutlet", "TA", "imgbtn_excel", "Excel")
         Dim file As String = response.Content.ReadAsStringAsync().Result
         Assert.Equal("OnlineItemStockReport.xls", response.Content.Headers.ContentDisposition.FileName)
         Assert.StartsWith("<center><span style='color:Purple'><b>Test Hospital</b><br/>Ring Road<br />111 222</span></center>", file)
@@ -82,7 +99,7 @@ Public Class ItemStockReportTests
     ' Job 4
     <Fact>
     Public Sub WordExportDownloadsTheTableTitledWithTheSessionsOutlet()
-        Dim response = ReportSite.Post(browser, Search(), "btnWord", "Word")
+        Dim response = Download(Search(), "btnWord", "Word")
         Dim file As String = response.Content.ReadAsStringAsync().Result
         Assert.Equal("OnlineItemStockReport.doc", response.Content.Headers.ContentDisposition.FileName)
         Assert.Contains("<b>Item Stock</b>  (Outlet : Alpha Store )", file)
@@ -107,12 +124,14 @@ Public Class ItemStockReportTests
 
     ' Job 6
     <Fact>
-    Public Sub CloseClearsTheTableAndHidesTheButtons()
+    Public Sub CloseClearsTheTableHidesTheButtonsAndForgetsTheRows()
         Dim page As String = ReportSite.PostForPage(browser, Search("ddlOutlet", "TA"), "ddlOutlet", "TA", "selStockType", "Z", "__EVENTTARGET", "btnhidCancel")
         Assert.Empty(ReportSite.Rows(page))
         Assert.DoesNotContain("name=""btnWord""", page)
         Assert.Matches("<option selected=""selected"" value=""--All--"">", page)
         Assert.Matches("<option selected=""selected"" value=""S"">", page)
+        ' Ctrl+P after Close finds no rows to print.
+        Assert.Contains("ShowError('Warning','No data found ');", ReportSite.PostForPage(browser, page, "btnPrint1", "Print"))
     End Sub
 
     ' The rules the search rests on
