@@ -39,7 +39,7 @@ Partial Class Indent_ItemStockReport
             dtCombo = objBB.GetOutletList(CStr(Session("HoCode")), CStr(Session("UserCode")), "")
             Dim i As Integer
             For i = 0 To dtCombo.Rows.Count - 1
-                StrConv(dtCombo.Rows(i)("OUC_DESC").ToString, ProperCase, 0)
+                dtCombo.Rows(i)("OUC_DESC") = StrConv(dtCombo.Rows(i)("OUC_DESC").ToString, ProperCase, 0)
             Next
             ddlOutlet.DataSource = dtCombo
             ddlOutlet.DataTextField = "OUC_DESC"
@@ -248,7 +248,7 @@ Partial Class Indent_ItemStockReport
             Response.Write("<span style='color:Maroon'><b>Item Stock</b>  (Outlet : " & System.Web.HttpContext.Current.Session("IndentOutletName") & " )<br /></span><br>")
             Response.Charset = ""
             Response.Cache.SetCacheability(HttpCacheability.NoCache)
-            Response.ContentType = "application/vnd.ms-excel"
+            Response.ContentType = "application/msword"
             EnableViewState = False
             Response.Write(sw.ToString)
             Response.Write("<tr></tr>")
