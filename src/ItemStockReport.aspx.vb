@@ -34,12 +34,11 @@ Partial Class Indent_ItemStockReport
         Try
             Dim dtCombo As DataTable = New DataTable
             Dim dtOutlets As DataTable = New DataTable
-            Const ProperCase As VbStrConv = VbStrConv.ProperCase
             Dim objBB As New IndentBLL
             dtCombo = objBB.GetOutletList(CStr(Session("HoCode")), CStr(Session("UserCode")), "")
             Dim i As Integer
             For i = 0 To dtCombo.Rows.Count - 1
-                dtCombo.Rows(i)("OUC_DESC") = StrConv(dtCombo.Rows(i)("OUC_DESC").ToString, ProperCase, 0)
+                dtCombo.Rows(i)("OUC_DESC") = StrConv(dtCombo.Rows(i)("OUC_DESC").ToString, VbStrConv.ProperCase)
             Next
             ddlOutlet.DataSource = dtCombo
             ddlOutlet.DataTextField = "OUC_DESC"

@@ -164,7 +164,7 @@ Namespace ASP
             dropDown.TemplateControl = Me
             dropDown.ApplyStyleSheetSkin(Me)
             dropDown.ID = "ddlOutlet"
-            dropDown.TabIndex = CShort(1)
+            dropDown.TabIndex = 1
             CType(dropDown, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "max-width: 189px;")
             Return dropDown
         End Function
@@ -320,7 +320,7 @@ Namespace ASP
             CType(button, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "")
             button.CssClass = "NewButton"
             button.Text = "Search"
-            button.TabIndex = CShort(6)
+            button.TabIndex = 6
             Return button
         End Function
 
