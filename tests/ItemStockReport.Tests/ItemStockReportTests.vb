@@ -20,7 +20,7 @@ Public Class ItemStockReportTests
         Return ReportSite.PostForPage(browser, ReportSite.SignIn(browser), pairs.Concat({"imgsearch", "Search"}).ToArray())
     End Function
 
-    ' Job 1
+    ' Opening the report
     <Fact>
     Public Sub OpeningWithoutSessionSendsToSignIn()
         Dim response = browser.GetAsync("ItemStockReport.aspx").Result
@@ -36,7 +36,7 @@ Public Class ItemStockReportTests
         Assert.Equal({"--All--", "Alpha Store", "Beta Pharmacy", "Stock", "Nil Stock", "All"}, options.ToArray())
     End Sub
 
-    ' Job 2
+    ' Searching stock
     <Fact>
     Public Sub SearchingOneOutletShowsItsHeadingRowItemsAndButtons()
         Dim page As String = Search("ddlOutlet", "TA")
@@ -74,7 +74,7 @@ Public Class ItemStockReportTests
         Return response
     End Function
 
-    ' Jobs 3 and 7
+    ' Excel export, and the log of the ended request
     <Fact>
     Public Sub ExcelExportDownloadsHeaderTableAndPrintedUserAndLogsTheEndedRequest()
         Dim response = Download(Search("ddlOutlet", "TA"), "ddlOutlet", "TA", "imgbtn_excel", "Excel")
@@ -96,7 +96,7 @@ Public Class ItemStockReportTests
         Assert.Contains("'imgbtn_excel'", fullPostbacks)
     End Sub
 
-    ' Job 4
+    ' Word export
     <Fact>
     Public Sub WordExportDownloadsTheTableTitledWithTheSessionsOutlet()
         Dim response = Download(Search(), "btnWord", "Word")
@@ -107,7 +107,7 @@ Public Class ItemStockReportTests
         Assert.Contains(">Tester One </td>", file)
     End Sub
 
-    ' Job 5
+    ' Printing
     <Fact>
     Public Sub HiddenPrintButtonClicksThePrintButtonInTheBrowser()
         Dim page As String = ReportSite.PostForPage(browser, Search(), "btnPrint1", "Print")
@@ -122,7 +122,7 @@ Public Class ItemStockReportTests
         Assert.Contains("ShowError('Warning','No data found ');", page)
     End Sub
 
-    ' Job 6
+    ' Closing
     <Fact>
     Public Sub CloseClearsTheTableHidesTheButtonsAndForgetsTheRows()
         Dim page As String = ReportSite.PostForPage(browser, Search("ddlOutlet", "TA"), "ddlOutlet", "TA", "selStockType", "Z", "__EVENTTARGET", "btnhidCancel")
